@@ -1,0 +1,25 @@
+Public Class frmLesson8
+
+    Private strProfileName As String
+    Private strProfileFileName As String
+
+    ''' <summary>
+    ''' Takes the profile file path first and the profile name second, the same order frmLesson9
+    ''' uses; both are stored unchanged.
+    ''' </summary>
+    Public Sub New(ByVal strProfileFN As String, ByVal strProfileN As String)
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        strProfileFileName = strProfileFN
+        strProfileName = strProfileN
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+End Class

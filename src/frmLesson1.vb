@@ -451,8 +451,8 @@ Public Class frmLesson1
         End Select
 
         ' Card images are read from a "res" folder beside the running assembly.
-        strImgFilePath = myAssembly.Location.Substring(0, InStrRev(myAssembly.Location, "\"))
-        strImgFilePath = strImgFilePath + "res\"
+        strImgFilePath = myAssembly.Location.Substring(0, InStrRev(myAssembly.Location, IO.Path.DirectorySeparatorChar))
+        strImgFilePath = strImgFilePath + "res" + IO.Path.DirectorySeparatorChar
 
         If strProfileName <> "" Then
             txtCurrentProfile.Text = strProfileName

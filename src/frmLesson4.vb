@@ -98,10 +98,10 @@ Public Class frmLesson4
             Me.Text = "Lesson 7 - Running Count - Pairs"
         End If
 
-        ' InStrRev returns the 1-based position of the last backslash, so the substring keeps the
-        ' folder including its trailing backslash and "res\" can be appended directly.
-        strFilePath = Reflection.Assembly.GetExecutingAssembly.Location.Substring(0, InStrRev(Reflection.Assembly.GetExecutingAssembly.Location, "\"))
-        strImgFilePath = strFilePath & "res\"
+        ' InStrRev returns the 1-based position of the last path separator, so the substring keeps the
+        ' folder including its trailing separator and "res" can be appended directly.
+        strFilePath = Reflection.Assembly.GetExecutingAssembly.Location.Substring(0, InStrRev(Reflection.Assembly.GetExecutingAssembly.Location, IO.Path.DirectorySeparatorChar))
+        strImgFilePath = strFilePath & "res" & IO.Path.DirectorySeparatorChar
 
         If strProfileName <> "" Then
             txtCurrentProfile.Text = strProfileName

@@ -62,9 +62,9 @@ Public Class frmLoadProfile
 
     Private Sub frmLoadProfile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
-        ' InStrRev is 1-based, so the trailing backslash is kept. For example, "C:\App\bj.exe"
+        ' InStrRev is 1-based, so the trailing separator is kept. For example, "C:\App\bj.exe"
         ' gives "C:\App\".
-        strFilePath = myAssembly.Location.Substring(0, InStrRev(myAssembly.Location, "\"))
+        strFilePath = myAssembly.Location.Substring(0, InStrRev(myAssembly.Location, IO.Path.DirectorySeparatorChar))
 
         If bTrial Then
             txtPlayerName.Text = "Demo"
@@ -90,15 +90,15 @@ Public Class frmLoadProfile
         If strFileName <> "" Then
             'Now we must extract the name of the profile to display as the "player name"
             For intCount = (strFileName.Length - 1) To 0 Step -1
-                If strFileName.Substring(intCount, 1) = "\" Then
+                If strFileName.Substring(intCount, 1) = IO.Path.DirectorySeparatorChar Then
                     intEndPoint = intCount
-                    ' This ends the loop after this pass, at the last backslash.
+                    ' This ends the loop after this pass, at the last separator.
                     intCount = 0
                 End If
             Next
 
-            ' The 7 skips the backslash and drops ".bjltc". For example, "C:\P\Ann.bjltc" has
-            ' length 14 and a backslash at index 4, so Substring(5, 3) gives "Ann".
+            ' The 7 skips the separator and drops ".bjltc". For example, "C:\P\Ann.bjltc" has
+            ' length 14 and a separator at index 4, so Substring(5, 3) gives "Ann".
             txtPlayerName.Text = strFileName.Substring(intEndPoint + 1, strFileName.Length - intEndPoint - 7)
         End If
     End Sub

@@ -116,8 +116,8 @@ Partial Public Class frmMain
         Dim oAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly
         'Location returns the complete path to the assembly,
         'strFilePath keeps only its directory
-        strFilePath = oAssembly.Location.Substring(0, InStrRev(oAssembly.Location, "\"))
-        strImgFilePath = strFilePath & "res\"
+        strFilePath = oAssembly.Location.Substring(0, InStrRev(oAssembly.Location, IO.Path.DirectorySeparatorChar))
+        strImgFilePath = strFilePath & "res" & IO.Path.DirectorySeparatorChar
 
         'Update player's profile to match current options
         UpdateTableLimit()
@@ -851,10 +851,9 @@ Partial Public Class frmMain
         Dim itemp As Integer = 0
 
         'Running count calculation..
-        If iDeck(iCurrentCard) >= 1 And iDeck(iCurrentCard) <= 19 Or _
-           iDeck(iCurrentCard) = 52 Then
+        If iDeck(iCurrentCard) Mod 52 >= 1 And iDeck(iCurrentCard) Mod 52 <= 20 Then
             iCurrentCount = iCurrentCount - 1
-        ElseIf iDeck(iCurrentCard) >= 32 And iDeck(iCurrentCard) <= 51 Then
+        ElseIf iDeck(iCurrentCard) Mod 52 >= 33 Or iDeck(iCurrentCard) Mod 52 = 0 Then
             iCurrentCount = iCurrentCount + 1
         End If
 
@@ -985,6 +984,64 @@ Partial Public Class frmMain
             mnuViewDecksRemaining.Text = "Hide Decks Remaining"
             bDecksRemainingVisible = True
         End If
+    End Sub
+#End Region
+#Region "Table Limit and Buy-In"
+    ''' <summary>
+    ''' Shows the table limits the way the Table Limit menu writes them, and checks that item.
+    ''' </summary>
+    Private Sub UpdateTableLimit()
+        Dim strLimit As String = "$" & iTableMin.ToString("#,##0", Globalization.CultureInfo.InvariantCulture) & " - $" & iTableMax.ToString("#,##0", Globalization.CultureInfo.InvariantCulture)
+        lblTableLimit.Text = strLimit
+        For Each mnuLimit As MenuItem In mnuTableLimit.MenuItems
+            mnuLimit.Checked = (mnuLimit.Text = strLimit)
+        Next
+    End Sub
+
+    Private Sub mnuTableLimit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuTableLimit5.Click, mnuTableLimit10.Click, mnuTableLimit25.Click, mnuTableLimit100.Click, mnuTableLimit500.Click
+        If sender Is mnuTableLimit5 Then
+            iTableMin = 5
+            iTableMax = 100
+        ElseIf sender Is mnuTableLimit10 Then
+            iTableMin = 10
+            iTableMax = 500
+        ElseIf sender Is mnuTableLimit25 Then
+            iTableMin = 25
+            iTableMax = 1000
+        ElseIf sender Is mnuTableLimit100 Then
+            iTableMin = 100
+            iTableMax = 5000
+        ElseIf sender Is mnuTableLimit500 Then
+            iTableMin = 500
+            iTableMax = 25000
+        End If
+        UpdateTableLimit()
+        UpdateButtons(False)
+    End Sub
+
+    Private Sub mnuBuyIn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuBuyIn100.Click, mnuBuyIn200.Click, mnuBuyIn300.Click, mnuBuyIn400.Click, mnuBuyIn500.Click
+        Dim iBuyIn As Integer = 0
+        If sender Is mnuBuyIn100 Then
+            iBuyIn = 100
+        ElseIf sender Is mnuBuyIn200 Then
+            iBuyIn = 200
+        ElseIf sender Is mnuBuyIn300 Then
+            iBuyIn = 300
+        ElseIf sender Is mnuBuyIn400 Then
+            iBuyIn = 400
+        ElseIf sender Is mnuBuyIn500 Then
+            iBuyIn = 500
+        End If
+        iCash += iBuyIn
+        iSessionBuyIn += iBuyIn
+        UpdateCash()
+        UpdateButtons(False)
+    End Sub
+#End Region
+#Region "View-Opponents Hands"
+    Private Sub mnuOpponentsHands_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuOpponentsHands.Click
+        bOpponentsHandsFaceDown = Not bOpponentsHandsFaceDown
+        mnuOpponentsHands.Checked = bOpponentsHandsFaceDown
     End Sub
 #End Region
 

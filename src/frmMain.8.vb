@@ -933,9 +933,11 @@ Public Sub RegistrationSuccessful()
     mnuLessonsLesson3.Enabled = True
     mnuLessonsLesson5.Enabled = True
     mnuLessonsLesson6.Enabled = True
+    mnuLessonsLesson7.Enabled = True
     mnuLessonsLesson8.Enabled = True
     mnuLessonsLesson9.Enabled = True
     mnuCreateProfile.Enabled = True
+    mnuOpponentsHands.Enabled = True
 
     'Alter the dealer speed trackbar
     trkDealerSpeed.TickFrequency = 1

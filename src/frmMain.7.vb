@@ -349,8 +349,8 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub mnuLessonsBasicStrategy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson1.Click, mnuLessonsLesson2.Click, mnuLessonsLesson3.Click
-        'Redirect to the basic strategy form, which takes lessons 1 to 3 
+    Private Sub mnuLessons_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson1.Click, mnuLessonsLesson2.Click, mnuLessonsLesson3.Click, mnuLessonsLesson5.Click, mnuLessonsLesson6.Click, mnuLessonsLesson7.Click, mnuLessonsLesson8.Click, mnuLessonsLesson9.Click
+        'Redirect to the form of the chosen lesson 
 
         If bTrialVersion = True Then
             'Check if the Trial is still valid 
@@ -358,55 +358,19 @@ Partial Public Class frmMain
             If iTrialReturn <> 1 Then TrialExpired(iTrialReturn)
         End If
 
-        Dim iLesson As Integer = 1
-        If sender Is mnuLessonsLesson2 Then
-            iLesson = 2
-        ElseIf sender Is mnuLessonsLesson3 Then
-            iLesson = 3
-        End If
-        Dim frmLesson1 As frmLesson1
-        frmLesson1 = New frmLesson1(strProfileFileName, strProfileName, iLesson, bTrialVersion)
-        frmLesson1.ShowDialog()
-
-    End Sub
-
-    Private Sub mnuLessonsCounting_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson5.Click, mnuLessonsLesson6.Click, mnuLessonsLesson7.Click
-        'Redirect to the practice module form, which takes lessons 4 to 7 
-
-        If bTrialVersion = True Then
-            'Check if the Trial is still valid 
-            Dim iTrialReturn As Integer = ValidateTrial(False)
-            If iTrialReturn <> 1 Then TrialExpired(iTrialReturn)
-        End If
-
-        Dim iLesson As Integer = 5
-        If sender Is mnuLessonsLesson6 Then
-            iLesson = 6
-        ElseIf sender Is mnuLessonsLesson7 Then
-            iLesson = 7
-        End If
-        Dim frmLesson4 As frmLesson4
-        frmLesson4 = New frmLesson4(strProfileFileName, strProfileName, iLesson, bTrialVersion)
-        frmLesson4.ShowDialog()
-
-    End Sub
-
-    Private Sub mnuLessonsTrueCount_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson8.Click, mnuLessonsLesson9.Click
-        'Redirect to the true count lessons 8 and 9 
-
-        If bTrialVersion = True Then
-            'Check if the Trial is still valid 
-            Dim iTrialReturn As Integer = ValidateTrial(False)
-            If iTrialReturn <> 1 Then TrialExpired(iTrialReturn)
-        End If
-
+        'frmLesson1 takes lessons 1 to 3 and frmLesson4 lessons 4 to 7 
+        Dim iLesson As Integer = Array.IndexOf(New MenuItem() {mnuLessonsLesson1, mnuLessonsLesson2, mnuLessonsLesson3, mnuLessonsLesson4, mnuLessonsLesson5, mnuLessonsLesson6, mnuLessonsLesson7}, sender) + 1
+        Dim frmLesson As Form
         If sender Is mnuLessonsLesson8 Then
-            Dim frmLesson8 As New frmLesson8(strProfileFileName, strProfileName)
-            frmLesson8.ShowDialog()
+            frmLesson = New frmLesson8(strProfileFileName, strProfileName)
+        ElseIf sender Is mnuLessonsLesson9 Then
+            frmLesson = New frmLesson9(strProfileFileName, strProfileName)
+        ElseIf iLesson <= 3 Then
+            frmLesson = New frmLesson1(strProfileFileName, strProfileName, iLesson, bTrialVersion)
         Else
-            Dim frmLesson9 As New frmLesson9(strProfileFileName, strProfileName)
-            frmLesson9.ShowDialog()
+            frmLesson = New frmLesson4(strProfileFileName, strProfileName, iLesson, bTrialVersion)
         End If
+        frmLesson.ShowDialog()
 
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class frmMain
 		lblGainLoss.Text = ConvertToMoney(dSessionGainOrLoss)
 	End Sub
 
-	'Writes an amount the way UpdateCash writes the chips
+	'Writes an amount as money, such as $12.50 or $100.00
 	Private Function ConvertToMoney(ByVal dAmount As Double) As String
 		If dAmount Mod 1 <> 0 Then
 			Return "$" & dAmount.ToString & "0"

@@ -214,11 +214,7 @@ Partial Public Class frmMain
     Private Sub UpdateCash()
 
         'Update Chip text box
-        If iCash Mod 1 <> 0 Then
-            txtChips.Text = "$" & iCash.ToString & "" & "0"
-        Else
-            txtChips.Text = "$" & iCash.ToString & "" & ".00"
-        End If
+        txtChips.Text = ConvertToMoney(iCash)
 
         'Update player 1's cash
         txtBet1.Text = iBet1.ToString

@@ -939,6 +939,17 @@ Public Sub RegistrationSuccessful()
     mnuCreateProfile.Enabled = True
     mnuOpponentsHands.Enabled = True
 
+    'Between hands mnuTableLimit5 is on, so the full version's limits and buy-ins come on with it
+    mnuTableLimit10.Enabled = mnuTableLimit5.Enabled
+    mnuTableLimit25.Enabled = mnuTableLimit5.Enabled
+    mnuTableLimit100.Enabled = mnuTableLimit5.Enabled
+    mnuTableLimit500.Enabled = mnuTableLimit5.Enabled
+    mnuBuyIn100.Enabled = mnuTableLimit5.Enabled
+    mnuBuyIn200.Enabled = mnuTableLimit5.Enabled
+    mnuBuyIn300.Enabled = mnuTableLimit5.Enabled
+    mnuBuyIn400.Enabled = mnuTableLimit5.Enabled
+    mnuBuyIn500.Enabled = mnuTableLimit5.Enabled
+
     'Alter the dealer speed trackbar
     trkDealerSpeed.TickFrequency = 1
     trkDealerSpeed.SmallChange = 1

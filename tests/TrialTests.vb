@@ -61,7 +61,9 @@ Public Class TrialTests
 
     Private Function TrialLocked(ByVal frm As frmMain) As MenuItem()
         Return {frm.mnuLessonsLesson2, frm.mnuLessonsLesson3, frm.mnuLessonsLesson5, frm.mnuLessonsLesson6, frm.mnuLessonsLesson7,
-                frm.mnuLessonsLesson8, frm.mnuLessonsLesson9, frm.mnuViewRunningCount, frm.mnuCreateProfile, frm.mnuOpponentsHands}
+                frm.mnuLessonsLesson8, frm.mnuLessonsLesson9, frm.mnuViewRunningCount, frm.mnuCreateProfile, frm.mnuOpponentsHands,
+                frm.mnuTableLimit10, frm.mnuTableLimit25, frm.mnuTableLimit100, frm.mnuTableLimit500,
+                frm.mnuBuyIn100, frm.mnuBuyIn200, frm.mnuBuyIn300, frm.mnuBuyIn400, frm.mnuBuyIn500}
     End Function
 
 End Class

@@ -49,7 +49,7 @@ Public Class ProfileTests
         BuyFullVersion(frm)
         Dim strName As String = "P" & Guid.NewGuid.ToString("N")
         Dim strFile As String = CreateProfile(frm, strName)
-        CallHidden(frm, "PictureBox1_Click", Nothing, EventArgs.Empty)
+        ClickChip(frm)
         'Player 10 and 9, dealer 9 and 8: a $5 win
         DealFrom(frm, 17, 21, 22, 25)
         frm.btnStand.PerformClick()
@@ -77,7 +77,7 @@ Public Class ProfileTests
         Dim frm As frmMain = StartTable()
         LoadProfile(frm)
         Dim strDemo As String = CStr(GetField(frm, "strProfileFileName"))
-        CallHidden(frm, "PictureBox1_Click", Nothing, EventArgs.Empty)
+        ClickChip(frm)
         DealFrom(frm, 17, 21, 22, 25)
         frm.btnStand.PerformClick()
         frm.Close()

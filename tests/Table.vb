@@ -74,6 +74,11 @@ Friend Module Table
         End Try
     End Sub
 
+    'Places a $5 bet with the $5 chip
+    Sub ClickChip(ByVal frm As frmMain)
+        CallHidden(frm, "PictureBox1_Click", Nothing, EventArgs.Empty)
+    End Sub
+
     'Deals the next hand with these cards on top of the shoe, in the order the table deals them
     Sub DealFrom(ByVal frm As frmMain, ByVal ParamArray iCards() As Integer)
         Dim iDeck() As Integer = CType(GetField(frm, "iDeck"), Integer())

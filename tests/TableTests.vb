@@ -121,9 +121,4 @@ Public Class TableTests
         frm.Close()
     End Sub
 
-    'Places a $5 bet with the $5 chip
-    Private Sub ClickChip(ByVal frm As frmMain)
-        CallHidden(frm, "PictureBox1_Click", Nothing, EventArgs.Empty)
-    End Sub
-
 End Class

@@ -481,8 +481,9 @@ Public Class frmLesson1
         iCnt = 0
         'fills array with random numbers and prevents repeating numbers by checking each number with the previous numbers
         Do
-            ' Randomize seeds Rnd from the timer. CInt rounds 51 * Rnd into the range 0 to 51.
-            iDeck(iCnt) = CInt(51 * Rnd)
+            ' Randomize seeds Rnd from the timer. Int truncates 52 * Rnd to a value from 0 to 51,
+            ' each equally likely.
+            iDeck(iCnt) = CInt(Int(52 * Rnd))
             For iCnt2 = 0 To iCnt
                 If iDeck(iCnt2) = iDeck(iCnt) And iCnt <> iCnt2 Then
                     bMatch = True
@@ -776,7 +777,7 @@ Public Class frmLesson1
         sum = 0
         x = UBound(iCardsArray)
 
-        For x = 0 To UBound(iCardsArray) - 1
+        For x = 0 To UBound(iCardsArray)
             ' Card numbers map to ranks in blocks of four: 1-4 are aces, 5-20 are ten-values,
             ' 21-24 nines, and so on down to 49-51 plus 0 as twos. Empty slots hold -1, and VB's
             ' Mod keeps the sign, so -1 Mod 52 is -1, matches no range and adds nothing.
@@ -1213,7 +1214,7 @@ Public Class frmLesson1
                 iSuggestedChoice = 3
             End If
         ElseIf iFaceUpCard >= 49 And iFaceUpCard <= 52 Then
-            If iPlayerTotal = 10 Or iPlayerTotal = 11 And iPlayerAces = 0 Then
+            If (iPlayerTotal = 10 Or iPlayerTotal = 11) And iPlayerAces = 0 Then
                 lblAdvice.Text = "If the dealer is showing a 2, you should double only if you have 10 or 11."
                 iSuggestedChoice = 3
             End If

@@ -188,9 +188,9 @@ Public Class frmLesson4
         bDup = False
         Randomize()
         For iCnt = 0 To (iNumberOfDecks * 52 - 1)
-            ' For one deck this draws 51 * Rnd() and converts it with CType, which rounds to the
-            ' nearest integer, so every value falls in 0..51.
-            iDeck(iCnt) = CType((iNumberOfDecks * 52 - 1) * Rnd(), Integer)
+            ' For one deck this draws 52 * Rnd() and Int truncates it, so every value in 0..51 is
+            ' equally likely.
+            iDeck(iCnt) = CType(Int(iNumberOfDecks * 52 * Rnd()), Integer)
             For iCnt2 = 0 To iCnt
                 If iDeck(iCnt2) = iDeck(iCnt) And iCnt <> iCnt2 Then
                     bDup = True
@@ -213,6 +213,7 @@ Public Class frmLesson4
             ' Image files are named from the card index mod 52 plus 1, so index 0 loads "1L.dat"
             ' and index 51 loads "52L.dat".
             strImgFileName = strImgFilePath & CType(iDeck(iCurrentCard) Mod 52 + 1, String) & "L.dat"
+            If pbCurrentCard.Image IsNot Nothing Then pbCurrentCard.Image.Dispose()
             pbCurrentCard.Image = Image.FromFile(strImgFileName)
             iCurrentCard = iCurrentCard + 1
 
@@ -221,6 +222,7 @@ Public Class frmLesson4
                 ' because 52 is even: pairs taken from 0 always leave two cards, so iCurrentCard
                 ' reaches exactly 52 and never points past the deck.
                 strImgFileName = strImgFilePath & CType(iDeck(iCurrentCard) Mod 52 + 1, String) & "L.dat"
+                If pbCurrentCard2.Image IsNot Nothing Then pbCurrentCard2.Image.Dispose()
                 pbCurrentCard2.Image = Image.FromFile(strImgFileName)
                 pbCurrentCard2.Visible = True
                 pbCurrentCard2.BringToFront()

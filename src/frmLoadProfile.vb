@@ -32,9 +32,9 @@ Public Class frmLoadProfile
         If txtPlayerName.Text.Length = 0 Then
             MsgBox("You must enter a profile name")
         Else
-            ' Browse fills strFileName; otherwise the path is built from the typed name in the
-            ' program's folder.
-            If strFileName = Nothing Then
+            ' Browse fills strFileName; otherwise, or once the name is edited, the path is built
+            ' from the typed name in the program's folder.
+            If strFileName = Nothing OrElse IO.Path.GetFileNameWithoutExtension(strFileName) <> txtPlayerName.Text Then
                 strFileName = strFilePath & txtPlayerName.Text & ".bjltc"
             End If
 

@@ -304,7 +304,7 @@ Partial Public Class frmMain
         ' every value exactly once. Later slots need more redraws as fewer values stay free.
         For iCnt = 0 To iNumberOfDecks * 52 - 1
             'Shuffle cards...
-            iDeck(iCnt) = CInt((iNumberOfDecks * 52 - 1) * Rnd())
+            iDeck(iCnt) = CInt(Int(iNumberOfDecks * 52 * Rnd()))
 
             'Re-Shuffle cards...if cards duplicate themselves
             For iCnt2 = 0 To iCnt

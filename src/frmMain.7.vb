@@ -142,7 +142,7 @@ Partial Public Class frmMain
                 btnDoubleDown.Enabled = bHandInProgress
             End If
         ElseIf iPlayer1CurrentHand = 2 Then
-            If iCash < iBet2 + iBet1 Or bPlayer1sDoubled Or iPlayer1sCardCount > 2 Then
+            If iCash < iBet1 + (iBet2 * 2) Or bPlayer1sDoubled Or iPlayer1sCardCount > 2 Then
                 btnDoubleDown.Enabled = False
             Else
                 btnDoubleDown.Enabled = bHandInProgress
@@ -585,13 +585,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Runs on each bet change made by the chip handlers. It enables Deal from the table limits
-    ''' alone.
+    ''' Runs on each bet change made by the chip handlers. It enables Deal for a bet within the
+    ''' table limits and covered by cash.
     ''' </summary>
     Private Sub txtBet_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBet1.TextChanged
         'Update the tooltips with the new information 
 
-        If iBet1 >= iTableMin And iBet1 <= iTableMax Then
+        If iBet1 >= iTableMin And iBet1 <= iTableMax And iBet1 <= iCash Then
             btnDeal.Enabled = True
             ToolTip1.SetToolTip(btnDeal, "Click to start a new hand")
         Else

@@ -263,6 +263,9 @@ Private Sub btnSplit_Click(ByVal sender As System.Object, ByVal e As System.Even
 
         'User did not split aces, get a card for their split hand
         DealCard(6, iPlayer1sCards, iPlayer1sCardCount, iPlayer1sAces, iPlayer1sCardsSum, True, 0)
+
+        'Check if they can double down on the split hand
+        UpdateButtons(True)
     End If
 End Sub
 
@@ -702,7 +705,7 @@ End Sub
 ''' </summary>
 Public Function AddCards(ByRef iCardsArray() As Integer, ByRef iAces As Integer) As Integer
 
-    ' The loop stops one short of UBound, so the last slot is never added. Slots not yet dealt
+    ' The loop runs through UBound, so all ten slots are added. Slots not yet dealt
     ' must hold a value that matches no rank, such as -1, because a 0 would count as a two.
     Dim iUBound As Integer
     Dim iCounter As Integer
@@ -715,7 +718,7 @@ Public Function AddCards(ByRef iCardsArray() As Integer, ByRef iAces As Integer)
     iAces = 0
 
     'Find the UBound of the array
-    iUBound = UBound(iCardsArray) - 1
+    iUBound = UBound(iCardsArray)
 
     'Loop through the array and add up the cards
     For iCounter = 0 To iUBound
@@ -772,14 +775,12 @@ Public Sub DisplayCardTotal(ByVal iPlayerNumber As Integer, ByVal iCardsSum As I
         ' An ace plus a ten-value card, two cards in all, sums to 11 with one ace. After a split,
         ' the same cards are not labelled Blackjack.
         strCardSum = "Blackjack"
-    End If
-
-    'if the card sum is less than 11 and the player has aces, display two sums
-    If (iCardsSum < 11 And iAces > 0) And bPlayer1Stands = False Then
+    'if the card sum is 11 or less and the player has aces, display two sums
+    ElseIf (iCardsSum <= 11 And iAces > 0) And bPlayer1Stands = False Then
         ' Only one ace can count as 11, since two would add 20. For example, an ace and a six sum
         ' to 7 and show as "7 or 17". Once bPlayer1Stands is True, only "17" is shown.
         strCardSum = strCardSum & " or " & (iCardsSum + 10).ToString
-    ElseIf iCardsSum < 11 And iAces > 0 And bPlayer1Stands = True Then
+    ElseIf iCardsSum <= 11 And iAces > 0 And bPlayer1Stands = True Then
         strCardSum = (iCardsSum + 10).ToString
     End If
 

@@ -55,7 +55,7 @@ Partial Public Class frmStatistics
         'load the lifetime stuff
         '----------------------------
         If strProfileFileName.Length > 0 AndAlso System.IO.File.Exists(strProfileFileName) Then
-            Dim srHandle As StreamReader = New StreamReader(strProfileFileName)
+            Using srHandle As StreamReader = New StreamReader(strProfileFileName)
             While srHandle.Peek <> -1
                 strSessionRecord = srHandle.ReadLine
                 ' Fields are split on "¡", and a SessionStats record needs at least 12 fields in a
@@ -80,7 +80,7 @@ Partial Public Class frmStatistics
                     iSessionCount += 1
                 End If
             End While
-            srHandle.Close()
+            End Using
             UpdateStats()
         End If
     End Sub

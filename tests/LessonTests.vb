@@ -45,6 +45,31 @@ Public Class LessonTests
     End Sub
 
     <Fact>
+    Public Sub LessonTwoAdvisesStandingOnSoftTwentyAgainstATwo()
+        Dim frm As frmMain = StartTable()
+        BuyFullVersion(frm)
+        Dim strAdvice As String = ""
+        Dim iChoice As Integer = 0
+        WithDialogs(AddressOf frm.mnuLessonsLesson2.PerformClick,
+                    Sub(f)
+                        Dim frmLesson As frmLesson1 = CType(f, frmLesson1)
+                        Do
+                            frmLesson.btnDeal.PerformClick()
+                        Loop Until CInt(GetField(frmLesson, "iSuggestedChoice")) <> 0
+                        'Player ace and nine, dealer showing a two
+                        SetField(frmLesson, "iPlayer1Cards", New Integer() {1, 21, -1, -1, -1, -1, -1, -1, -1, -1})
+                        SetField(frmLesson, "iDealerCards", New Integer() {17, 49, -1, -1, -1, -1, -1, -1, -1, -1})
+                        frmLesson.DisplayAdvice()
+                        strAdvice = frmLesson.lblAdvice.Text
+                        iChoice = CInt(GetField(frmLesson, "iSuggestedChoice"))
+                        f.Close()
+                    End Sub)
+        Assert.StartsWith("If the dealer is showing a 2 or 3, you should hit if you have soft 17", strAdvice)
+        Assert.Equal(2, iChoice)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub LessonsFiveToSevenSetUpPairsAndTheRunningCount()
         Dim frm As frmMain = StartTable()
         BuyFullVersion(frm)

@@ -74,9 +74,12 @@ Friend Module Table
         End Try
     End Sub
 
-    'Places a $5 bet with the $5 chip
-    Sub ClickChip(ByVal frm As frmMain)
-        CallHidden(frm, "PictureBox1_Click", Nothing, EventArgs.Empty)
+    'The $25 chip's click handler
+    Public Const TwentyFiveChip As String = "PictureBox2_Click"
+
+    'Clicks a chip, by default the $5 chip, which places a $5 bet
+    Sub ClickChip(ByVal frm As frmMain, Optional ByVal strChip As String = "PictureBox1_Click")
+        CallHidden(frm, strChip, Nothing, EventArgs.Empty)
     End Sub
 
     'Deals the next hand with these cards on top of the shoe, in the order the table deals them

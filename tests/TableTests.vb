@@ -121,4 +121,50 @@ Public Class TableTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub SoftTotalIsShownUpToTwentyOne()
+        Dim frm As frmMain = StartTable()
+        ClickChip(frm)
+        'Player ace and four, dealer ten (face down) and nine, then the player draws a six
+        DealFrom(frm, 1, 17, 41, 21, 33)
+        Assert.Equal("Player 1 - 5 or 15", frm.lblPlayer1.Text)
+        frm.btnHit.PerformClick()
+        Assert.Equal("Player 1 - 11 or 21", frm.lblPlayer1.Text)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DealStaysOffWhileTheBetIsOverTheCash()
+        Dim frm As frmMain = StartTable()
+        For iChip As Integer = 1 To 3
+            ClickChip(frm, TwentyFiveChip)
+        Next
+        'A $75 bet: player ten and six stands against the dealer's ten and nine
+        DealFrom(frm, 17, 18, 33, 21)
+        frm.btnStand.PerformClick()
+        Assert.Equal("$25.00", frm.txtChips.Text)
+        Assert.False(frm.btnDeal.Enabled)
+        frm.btnBetLess.PerformClick()
+        ClickChip(frm, TwentyFiveChip)
+        Assert.Equal("50", frm.txtBet1.Text)
+        Assert.False(frm.btnDeal.Enabled)
+        ClickChip(frm, TwentyFiveChip)
+        Assert.True(frm.btnDeal.Enabled)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SplitHandDoublesOnlyWhenTheCashCoversBothBets()
+        Dim frm As frmMain = StartTable()
+        For iChip As Integer = 1 To 2
+            ClickChip(frm, TwentyFiveChip)
+        Next
+        'Two $50 hands on $100: player eights, dealer ten (face down) and nine, the split hand draws a two
+        DealFrom(frm, 25, 17, 26, 21, 49)
+        frm.btnSplit.PerformClick()
+        Assert.Equal(2, CInt(GetField(frm, "iPlayer1sCardCount")))
+        Assert.False(frm.btnDoubleDown.Enabled)
+        frm.Close()
+    End Sub
+
 End Class

@@ -981,7 +981,7 @@ Public Class frmLesson1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewStrategyCard.Click
+    Private Sub btnViewStrategyCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewStrategyCard.Click
         Dim frmSC As New frmStrategyCard
         frmSC.ShowDialog()
     End Sub

@@ -21,7 +21,7 @@ Public Class frmLesson4
     Dim bCorrect As Boolean = True
     Dim StartTime As DateTime
     Dim iMistakes As Integer = 0
-    Dim iVal As String
+    Dim strTime As String
     Dim iHours As Integer = 0
     Dim iMinutes As Integer = 0
     Dim iSeconds As Integer = 0
@@ -56,7 +56,7 @@ Public Class frmLesson4
         bTrialVersion = bTrialVer
     End Sub
 
-    Private Sub frmPracticeCounting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLesson4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If bTrialVersion Then
             lblTrialNote.Visible = True
         Else
@@ -138,22 +138,22 @@ Public Class frmLesson4
                 Dim objReader As New System.IO.StreamReader(strProfileFileName)
                 Do While objReader.Peek() <> -1
                     strHistoryEntry = objReader.ReadLine()
-                    Dim srLesson As String = ""
+                    Dim strLesson As String = ""
                     If iLesson = 7 Then
-                        srLesson = "Lesson 7"
+                        strLesson = "Lesson 7"
                     ElseIf iLesson = 6 Then
-                        srLesson = "Lesson 6"
+                        strLesson = "Lesson 6"
                     ElseIf iLesson = 5 Then
-                        srLesson = "Lesson 5"
+                        strLesson = "Lesson 5"
                     ElseIf iLesson = 4 Then
-                        srLesson = "Lesson 4"
+                        strLesson = "Lesson 4"
                     End If
                     ' Each matching line must have at least four fields. Index 3 is assigned
                     ' below, and lines from the writer always have four.
                     strHistory = strHistoryEntry.Split(New Char() {ChrW(161)})
                     ' The lesson tag is dropped by shifting the fields left, which leaves time,
                     ' mistakes and date in the history columns.
-                    If strHistory(0) = srLesson Then
+                    If strHistory(0) = strLesson Then
                         strHistory(0) = strHistory(1)
                         strHistory(1) = strHistory(2)
                         strHistory(2) = strHistory(3)
@@ -173,7 +173,7 @@ Public Class frmLesson4
         End If
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
@@ -296,10 +296,10 @@ Public Class frmLesson4
         ' iCnt is a form-level field also used by the load loop and ShuffleCards; it is reused
         ' here as a plain loop index.
         For iCnt = 0 To (iTries - 1)
-            iVal = lvHistory.Items(iCnt).SubItems(0).Text
-            iMinutes = CInt(iMinutes + CDbl(iVal.Substring(0, 2)))
-            iSeconds = CInt(iSeconds + CDbl(iVal.Substring(3, 2)))
-            iMS = CInt(iMS + CDbl(iVal.Substring(6, 2)))
+            strTime = lvHistory.Items(iCnt).SubItems(0).Text
+            iMinutes = CInt(iMinutes + CDbl(strTime.Substring(0, 2)))
+            iSeconds = CInt(iSeconds + CDbl(strTime.Substring(3, 2)))
+            iMS = CInt(iMS + CDbl(strTime.Substring(6, 2)))
         Next
         ' Carries are folded upward: hundredths into seconds, seconds into minutes, minutes into
         ' hours. Example: "01:30.50" plus "00:45.75" gives 125 hundredths, 75 seconds and 1

@@ -13,7 +13,7 @@ Partial Public Class frmMain
         SaveStats()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'If trial version, validate trial
         Dim iResults As Integer = 0
@@ -247,7 +247,7 @@ Partial Public Class frmMain
         lblPlayer5.Text = "Player 5"
 
         ' UpdateCardCount reads iDeck(iCurrentCard) before the ReDim below, so iDeck must already
-        ' hold at least one element here, including on the first call from Form1_Load. The count
+        ' hold at least one element here, including on the first call from frmMain_Load. The count
         ' change it makes is discarded by the reset that follows. Its text boxes are overwritten
         ' below. What lasts is iShoeLeft, set to 1 - 1/(N*52) with the current deck count.
         iCurrentCard = 0

@@ -116,7 +116,7 @@ Partial Public Class frmMain
         Me.pbPlayer2Card1 = New System.Windows.Forms.PictureBox
         Me.btnDoubleDown = New System.Windows.Forms.Button
         Me.btnSplit = New System.Windows.Forms.Button
-        Me.pb250Chip = New System.Windows.Forms.PictureBox
+        Me.pb1Chip = New System.Windows.Forms.PictureBox
         Me.pb5Chip = New System.Windows.Forms.PictureBox
         Me.pb25Chip = New System.Windows.Forms.PictureBox
         Me.pb100Chip = New System.Windows.Forms.PictureBox
@@ -238,7 +238,7 @@ Partial Public Class frmMain
         CType(Me.pbPlayer2Card3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pbPlayer2Card2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pbPlayer2Card1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.pb250Chip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pb1Chip, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb5Chip, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb25Chip, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb100Chip, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1141,16 +1141,16 @@ Partial Public Class frmMain
         Me.btnSplit.TabIndex = 69
         Me.btnSplit.Text = "S&plit"
         '
-        'pb250Chip
+        'pb1Chip
         '
-        Me.pb250Chip.AccessibleDescription = ""
-        Me.pb250Chip.Image = CType(resources.GetObject("pb250Chip.Image"), System.Drawing.Image)
-        Me.pb250Chip.Location = New System.Drawing.Point(190, 483)
-        Me.pb250Chip.Name = "pb250Chip"
-        Me.pb250Chip.Size = New System.Drawing.Size(63, 63)
-        Me.pb250Chip.TabIndex = 70
-        Me.pb250Chip.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.pb250Chip, "Increase or Decrease your bet by $1")
+        Me.pb1Chip.AccessibleDescription = ""
+        Me.pb1Chip.Image = CType(resources.GetObject("pb1Chip.Image"), System.Drawing.Image)
+        Me.pb1Chip.Location = New System.Drawing.Point(190, 483)
+        Me.pb1Chip.Name = "pb1Chip"
+        Me.pb1Chip.Size = New System.Drawing.Size(63, 63)
+        Me.pb1Chip.TabIndex = 70
+        Me.pb1Chip.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.pb1Chip, "Increase or Decrease your bet by $1")
         '
         'pb5Chip
         '
@@ -2152,7 +2152,7 @@ Partial Public Class frmMain
         Me.Controls.Add(Me.pb100Chip)
         Me.Controls.Add(Me.pb25Chip)
         Me.Controls.Add(Me.pb5Chip)
-        Me.Controls.Add(Me.pb250Chip)
+        Me.Controls.Add(Me.pb1Chip)
         Me.Controls.Add(Me.btnSplit)
         Me.Controls.Add(Me.btnDoubleDown)
         Me.Controls.Add(Me.pbPlayer2Card10)
@@ -2248,7 +2248,7 @@ Partial Public Class frmMain
         CType(Me.pbPlayer2Card3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbPlayer2Card2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbPlayer2Card1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.pb250Chip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pb1Chip, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb5Chip, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb25Chip, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb100Chip, System.ComponentModel.ISupportInitialize).EndInit()

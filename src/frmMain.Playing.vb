@@ -212,7 +212,7 @@ Partial Public Class frmMain
             ToolTip1.SetToolTip(btnDeal, "You don't have enough chips for your current bet. Lower your bet to play.")
         End If
 
-        pb250Chip.Enabled = Not bHandInProgress
+        pb1Chip.Enabled = Not bHandInProgress
         pb5Chip.Enabled = Not bHandInProgress
         pb25Chip.Enabled = Not bHandInProgress
         pb100Chip.Enabled = Not bHandInProgress
@@ -332,7 +332,7 @@ Partial Public Class frmMain
 
     End Function
 
-    Private Sub mnuToolsPracticeCounting_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson4.Click
+    Private Sub mnuLessonsLesson4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuLessonsLesson4.Click
         'Redirect to the practice module form 
 
         If bTrialVersion = True Then
@@ -434,7 +434,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub pb250Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb250Chip.Click
+    Private Sub pb1Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb1Chip.Click
         ' || To add to bet || 
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 
@@ -467,7 +467,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb5Chip.Click
+    Private Sub pb5Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb5Chip.Click
         ' || To add to bet || 
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 
@@ -494,7 +494,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb25Chip.Click
+    Private Sub pb25Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb25Chip.Click
         ' || To add to bet || 
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 
@@ -526,7 +526,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb100Chip.Click
+    Private Sub pb100Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb100Chip.Click
         ' || To add to bet || 
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 
@@ -555,7 +555,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb500Chip.Click
+    Private Sub pb500Chip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb500Chip.Click
         ' || To add to bet || 
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 

@@ -69,7 +69,7 @@ Partial Public Class frmMain
     Friend WithEvents pbPlayer2Card3 As System.Windows.Forms.PictureBox
     Friend WithEvents btnDoubleDown As System.Windows.Forms.Button
     Friend WithEvents btnSplit As System.Windows.Forms.Button
-    Friend WithEvents pb250Chip As System.Windows.Forms.PictureBox
+    Friend WithEvents pb1Chip As System.Windows.Forms.PictureBox
     Friend WithEvents lblPlayers As System.Windows.Forms.Label
     Friend WithEvents txtPlayers As System.Windows.Forms.TextBox
     Friend WithEvents btnMorePlayers As System.Windows.Forms.Button

@@ -75,10 +75,10 @@ Friend Module Table
     End Sub
 
     'The $25 chip's click handler
-    Public Const TwentyFiveChip As String = "PictureBox2_Click"
+    Public Const TwentyFiveChip As String = "pb25Chip_Click"
 
     'Clicks a chip, by default the $5 chip, which places a $5 bet
-    Sub ClickChip(ByVal frm As frmMain, Optional ByVal strChip As String = "PictureBox1_Click")
+    Sub ClickChip(ByVal frm As frmMain, Optional ByVal strChip As String = "pb5Chip_Click")
         CallHidden(frm, strChip, Nothing, EventArgs.Empty)
     End Sub
 

@@ -3,7 +3,7 @@ Public Class TrialTests
     <Fact>
     Public Sub ValidateTrialAnswersByTheTrialRecord()
         Dim frm As frmMain = StartTable()
-        'Form1_Load made the record and counted the first start; a check counts none
+        'frmMain_Load made the record and counted the first start; a check counts none
         Assert.Equal("1", IO.File.ReadAllLines(TrialRecordFile())(1))
         Assert.Equal(1, Validate(frm, False))
         Assert.Equal("1", IO.File.ReadAllLines(TrialRecordFile())(1))

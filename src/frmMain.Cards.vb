@@ -18,9 +18,9 @@ Private Sub btnDoubleDown_Click(ByVal sender As System.Object, ByVal e As System
     'First find out how many hands the player is playing currently
 
     If iPlayer1CurrentHand = 1 Then   'Player has not split
-        ' Cash must cover both bets once this one is doubled. For example, with iBet1 = 10 and
-        ' iBet2 = 0, iCash must be at least 20.
-        If iCash < (iBet1 * 2 + iBet2) Then
+        ' Cash must cover both bets once this one is doubled. For example, with dBet1 = 10 and
+        ' dBet2 = 0, dCash must be at least 20.
+        If dCash < (dBet1 * 2 + dBet2) Then
             'Disable the double down button, the player cannot cover their bet
             btnDoubleDown.Enabled = False
             ' The bet and the cards stay as they were; only the button is turned off.
@@ -28,7 +28,7 @@ Private Sub btnDoubleDown_Click(ByVal sender As System.Object, ByVal e As System
         End If
 
         'Double the bet
-        iBet1 = iBet1 * 2
+        dBet1 = dBet1 * 2
 
         'Deal the player another card
         bPlayer1Doubled = True
@@ -41,15 +41,15 @@ Private Sub btnDoubleDown_Click(ByVal sender As System.Object, ByVal e As System
         'End the hand
         PlayerStands()
     ElseIf iPlayer1CurrentHand = 2 Then    'Player has split
-        ' The same rule applies to the split hand: the doubled iBet2 plus iBet1 must fit in iCash.
-        If iCash < (iBet2 * 2 + iBet1) Then
+        ' The same rule applies to the split hand: the doubled dBet2 plus dBet1 must fit in dCash.
+        If dCash < (dBet2 * 2 + dBet1) Then
             'Disable the double down button, the player cannot cover their bet
             btnDoubleDown.Enabled = False
             Exit Sub
         End If
 
         'Double the bet
-        iBet2 = iBet2 * 2
+        dBet2 = dBet2 * 2
         bPlayer1sDoubled = True
 
         'Deal another card to the split hand
@@ -72,7 +72,7 @@ Private Sub btnDoubleDown_Click(ByVal sender As System.Object, ByVal e As System
 
         'Now that the user is playing their first hand, check if they can
         'double down on it
-        If iCash < (iBet1 * 2 + iBet2) Then
+        If dCash < (dBet1 * 2 + dBet2) Then
             'Disable the double down button, the player cannot cover their bet
             btnDoubleDown.Enabled = False
         End If
@@ -84,7 +84,7 @@ End Sub
 
 ''' <summary>
 ''' This only ever enables btnSplit and never disables it. It applies only to player 1's unsplit
-''' hand, and only when cash covers twice iBet1, because the second hand takes the same bet. Cards
+''' hand, and only when cash covers twice dBet1, because the second hand takes the same bet. Cards
 ''' pair by rank: each rank takes four consecutive values of card Mod 52, so a King and a Queen are
 ''' not a pair even though both score 10.
 ''' </summary>
@@ -92,7 +92,7 @@ Private Sub CanPlayerSplit(ByVal iPlayer As Integer)
 
     'This function will check if the two active player's cards can be split
 
-    If iPlayer = 1 And iPlayer1CurrentHand = 1 And iCash >= (iBet1 * 2) Then
+    If iPlayer = 1 And iPlayer1CurrentHand = 1 And dCash >= (dBet1 * 2) Then
         'First check if both cards are of the same rank
         'If so, enable the split button
 
@@ -226,7 +226,7 @@ Private Sub btnSplit_Click(ByVal sender As System.Object, ByVal e As System.Even
     lblPlayer1s.Visible = True
 
     'Set the bet of the second hand equal to the first
-    iBet2 = iBet1
+    dBet2 = dBet1
 
     'Display the ante
     txtBet2.Visible = True
@@ -287,7 +287,7 @@ Private Sub btnNewGame_Click(ByVal sender As System.Object, ByVal e As System.Ev
     btnNewGame.Visible = False
 
     'Set cash to 100
-    iCash = 100
+    dCash = 100
     ' iSessionBuyIn accumulates across games, so two new games in one session add up to 200.
     iSessionBuyIn += 100
 

@@ -140,7 +140,7 @@ Partial Public Class frmMain
         End If
 
         'Disable deal button if player doesn't have any chips left
-        If iBet1 = 0 Then
+        If dBet1 = 0 Then
             btnDeal.Enabled = False
             Dim strToolTip As String = ""
             strToolTip = "Click on the chips below to place your bet. The current table limits are " & iTableMin.ToString & " to " & iTableMax.ToString & "."
@@ -214,15 +214,15 @@ Partial Public Class frmMain
     Private Sub UpdateCash()
 
         'Update Chip text box
-        txtChips.Text = ConvertToMoney(iCash)
+        txtChips.Text = ConvertToMoney(dCash)
 
         'Update player 1's cash
-        txtBet1.Text = iBet1.ToString
+        txtBet1.Text = dBet1.ToString
 
         ' The split bet box is refreshed only while the split hand is shown. ClearCards hides it
-        ' and zeroes iBet2.
+        ' and zeroes dBet2.
         If lblPlayer1s.Visible = True Then
-            txtBet2.Text = iBet2.ToString
+            txtBet2.Text = dBet2.ToString
         End If
 
     End Sub
@@ -249,7 +249,7 @@ Partial Public Class frmMain
         ' UpdateCardCount reads iDeck(iCurrentCard) before the ReDim below, so iDeck must already
         ' hold at least one element here, including on the first call from frmMain_Load. The count
         ' change it makes is discarded by the reset that follows. Its text boxes are overwritten
-        ' below. What lasts is iShoeLeft, set to 1 - 1/(N*52) with the current deck count.
+        ' below. What lasts is dShoeLeft, set to 1 - 1/(N*52) with the current deck count.
         iCurrentCard = 0
 
         'Reset internal running count
@@ -488,7 +488,7 @@ Partial Public Class frmMain
         ClearCards()
 
         'Reshuffles deck
-        If iShoeLeft <= (iPlayers + 1) * 0.1 Then
+        If dShoeLeft <= (iPlayers + 1) * 0.1 Then
             ShuffleCards()
         End If
 
@@ -660,10 +660,10 @@ Partial Public Class frmMain
             If iPlayerInsurance = 1 Then
                 ' Losing insurance costs half the main bet. This is floating-point division, so a
                 ' bet of 25 costs 12.5 and leaves cash with a fraction (see UpdateCash).
-                iCash = iCash - iBet1 / 2
+                dCash = dCash - dBet1 / 2
             End If
             If iPlayerInsurance = 1 Then
-                dSessionGainOrLoss = dSessionGainOrLoss - iBet1 / 2
+                dSessionGainOrLoss = dSessionGainOrLoss - dBet1 / 2
             End If
 
             UpdateCash()
@@ -677,10 +677,10 @@ Partial Public Class frmMain
 
             If iPlayerInsurance = 1 Then
                 ' Same half-bet charge as above: a bet of 20 costs 10.
-                iCash = iCash - iBet1 / 2
+                dCash = dCash - dBet1 / 2
             End If
             If iPlayerInsurance = 1 Then
-                dSessionGainOrLoss = dSessionGainOrLoss - iBet1 / 2
+                dSessionGainOrLoss = dSessionGainOrLoss - dBet1 / 2
             End If
 
             UpdateCash()
@@ -773,7 +773,7 @@ Partial Public Class frmMain
         ' Clear everything related to Player 1's Split hand
         lblPlayer1s.Visible = False
 
-        iBet2 = 0
+        dBet2 = 0
         txtBet2.Visible = False
 
         pbPlayer1sCard1.Visible = False
@@ -869,11 +869,11 @@ Partial Public Class frmMain
 
         ' The card at iCurrentCard counts as dealt. For example, 2 decks with iCurrentCard 25 give
         ' 1 - 26/104 = 0.75.
-        iShoeLeft = 1 - ((iCurrentCard + 1) / (iNumberOfDecks * 52))
+        dShoeLeft = 1 - ((iCurrentCard + 1) / (iNumberOfDecks * 52))
 
         ' The loop finds where the decimal point sits and cuts there, so 74.038 shows as "74%" and
         ' a whole 75 as "75%".
-        strTrueCount = (iShoeLeft * 100).ToString
+        strTrueCount = (dShoeLeft * 100).ToString
         iCnt2 = strTrueCount.Length
         itemp2 = strTrueCount.Length
 
@@ -889,7 +889,7 @@ Partial Public Class frmMain
 
         ' Decks left is the shoe fraction times the deck count, cut to 4 characters: 0.74038 * 2 =
         ' 1.4807 shows as "1.48".
-        strTrueCount = (iShoeLeft * iNumberOfDecks).ToString
+        strTrueCount = (dShoeLeft * iNumberOfDecks).ToString
 
         itemp2 = strTrueCount.Length
         If itemp2 > 4 Then
@@ -900,7 +900,7 @@ Partial Public Class frmMain
 
         ' True count is the running count per deck left. For example, 5 over 1.5 decks is 3.333,
         ' shown as "3.3". A negative value keeps one more character, so it shows as "-3.3".
-        strTrueCount = (iCurrentCount / (iShoeLeft * iNumberOfDecks)).ToString
+        strTrueCount = (iCurrentCount / (dShoeLeft * iNumberOfDecks)).ToString
 
         itemp2 = strTrueCount.Length
 
@@ -1028,7 +1028,7 @@ Partial Public Class frmMain
         ElseIf sender Is mnuBuyIn500 Then
             iBuyIn = 500
         End If
-        iCash += iBuyIn
+        dCash += iBuyIn
         iSessionBuyIn += iBuyIn
         UpdateCash()
         UpdateButtons(False)

@@ -136,13 +136,13 @@ Partial Public Class frmMain
             ' Doubling the main hand needs cash for the split bet plus twice the main bet, so bets
             ' of 10 and 10 need 30. It is also refused after a double, or once the hand has more
             ' than two cards.
-            If iCash < iBet2 + (iBet1 * 2) Or bPlayer1Doubled Or iPlayer1CardCount > 2 Then
+            If dCash < dBet2 + (dBet1 * 2) Or bPlayer1Doubled Or iPlayer1CardCount > 2 Then
                 btnDoubleDown.Enabled = False
             Else
                 btnDoubleDown.Enabled = bHandInProgress
             End If
         ElseIf iPlayer1CurrentHand = 2 Then
-            If iCash < iBet1 + (iBet2 * 2) Or bPlayer1sDoubled Or iPlayer1sCardCount > 2 Then
+            If dCash < dBet1 + (dBet2 * 2) Or bPlayer1sDoubled Or iPlayer1sCardCount > 2 Then
                 btnDoubleDown.Enabled = False
             Else
                 btnDoubleDown.Enabled = bHandInProgress
@@ -169,7 +169,7 @@ Partial Public Class frmMain
             Else
 
                 'Check if they have enough cash for insurance 
-                If iCash >= iBet1 + (iBet1 * 0.5) Then
+                If dCash >= dBet1 + (dBet1 * 0.5) Then
 
                     'Ask them if they want insurance 
                     If MsgBox("Would you like Insurance?", MsgBoxStyle.YesNo, "Insurance") = MsgBoxResult.Yes Then
@@ -178,7 +178,7 @@ Partial Public Class frmMain
                         iPlayerInsurance = 0
                     End If
                 Else
-                    ' Insurance needs cash of 1.5 times iBet1, so a bet of 20 needs 30. Below
+                    ' Insurance needs cash of 1.5 times dBet1, so a bet of 20 needs 30. Below
                     ' that, the answer is recorded as no.
                     MsgBox("You don't have enough money for insurance.")
                     iPlayerInsurance = 0
@@ -192,7 +192,7 @@ Partial Public Class frmMain
 
         'If the bet is less that the cash and the bet is not 0 and the bet must be between the table min
         'and the table max 
-        If iBet1 <= iCash And iBet1 > 0 And (iBet1 >= iTableMin And iBet1 <= iTableMax) Then
+        If dBet1 <= dCash And dBet1 > 0 And (dBet1 >= iTableMin And dBet1 <= iTableMax) Then
             ' Deal needs a bet above 0, within the table limits and covered by cash, with no hand
             ' in progress.
             btnDeal.Enabled = Not bHandInProgress
@@ -205,7 +205,7 @@ Partial Public Class frmMain
         End If
 
         'If they don't have enough chips, disable the deal button 
-        If iCash < iBet1 Then
+        If dCash < dBet1 Then
             ' This runs after the limits check so that its tooltip replaces the limits message
             ' when cash is the reason Deal is off.
             btnDeal.Enabled = False
@@ -224,7 +224,7 @@ Partial Public Class frmMain
         BtnSubtractDeck.Enabled = Not bHandInProgress
 
         'If they can't play with the lowest amount of chips then they can't play again 
-        If iCash < 5 Then
+        If dCash < 5 Then
 
             ' Below 5 cash the New Game button is shown. It is never hidden here.
             btnNewGame.Visible = True
@@ -444,26 +444,26 @@ Partial Public Class frmMain
         If btnBetMore.FlatStyle = Windows.Forms.FlatStyle.Flat Then
             ' This chip steps the bet by 1. A flat btnBetMore selects adding, and any other style
             ' subtracts.
-            If iCash >= iBet1 + 1 And iBet1 + 1 <= iTableMax Then
-                iBet1 += 1
+            If dCash >= dBet1 + 1 And dBet1 + 1 <= iTableMax Then
+                dBet1 += 1
             Else
-                If iCash <= iTableMax Then
-                    iBet1 = iCash
+                If dCash <= iTableMax Then
+                    dBet1 = dCash
                 Else
-                    iBet1 = iTableMax
+                    dBet1 = iTableMax
                 End If
             End If
         Else
-            If iBet1 >= 1 Then
-                iBet1 -= 1
+            If dBet1 >= 1 Then
+                dBet1 -= 1
             Else
-                iBet1 = 0
+                dBet1 = 0
             End If
         End If
 
         ' Setting the text raises txtBet_TextChanged when the value changes, which refreshes the
         ' Deal button.
-        txtBet1.Text = iBet1
+        txtBet1.Text = dBet1
 
     End Sub
 
@@ -472,25 +472,25 @@ Partial Public Class frmMain
         'If bet button is pressed add the appropriate amount 
         'Add amount unless it exceeds the limit-- then max the amount of chips 
         If btnBetMore.FlatStyle = Windows.Forms.FlatStyle.Flat Then
-            If iCash >= iBet1 + 5 And iBet1 + 5 <= iTableMax Then
-                iBet1 += 5
+            If dCash >= dBet1 + 5 And dBet1 + 5 <= iTableMax Then
+                dBet1 += 5
             Else
-                If iCash <= iTableMax Then
-                    iBet1 = iCash
+                If dCash <= iTableMax Then
+                    dBet1 = dCash
                 Else
-                    iBet1 = iTableMax
+                    dBet1 = iTableMax
                 End If
             End If
 
         Else
-            If iBet1 >= 5 Then
-                iBet1 -= 5
+            If dBet1 >= 5 Then
+                dBet1 -= 5
             Else
-                iBet1 = 0
+                dBet1 = 0
             End If
         End If
 
-        txtBet1.Text = iBet1
+        txtBet1.Text = dBet1
 
     End Sub
 
@@ -504,25 +504,25 @@ Partial Public Class frmMain
         If btnBetMore.FlatStyle = Windows.Forms.FlatStyle.Flat Then
             ' If the step would pass cash or iTableMax, the bet is set to the smaller of the two
             ' instead. With cash 120, limit 100 and bet 90, a 25 chip gives 100.
-            If iCash >= iBet1 + 25 And iBet1 + 25 <= iTableMax Then
-                iBet1 += 25
+            If dCash >= dBet1 + 25 And dBet1 + 25 <= iTableMax Then
+                dBet1 += 25
             Else
-                If iCash <= iTableMax Then
-                    iBet1 = iCash
+                If dCash <= iTableMax Then
+                    dBet1 = dCash
                 Else
-                    iBet1 = iTableMax
+                    dBet1 = iTableMax
                 End If
             End If
         Else
-            If iBet1 >= 25 Then
-                iBet1 -= 25
+            If dBet1 >= 25 Then
+                dBet1 -= 25
             Else
                 ' Subtracting more than the bet leaves 0, so the bet never goes negative.
-                iBet1 = 0
+                dBet1 = 0
             End If
         End If
 
-        txtBet1.Text = iBet1
+        txtBet1.Text = dBet1
 
     End Sub
 
@@ -534,24 +534,24 @@ Partial Public Class frmMain
         'If bet button is "less" then take away the appropriate amount 
         'Take away amount unless it excceds - 0
         If btnBetMore.FlatStyle = Windows.Forms.FlatStyle.Flat Then
-            If iCash >= iBet1 + 100 And iBet1 + 100 <= iTableMax Then
-                iBet1 += 100
+            If dCash >= dBet1 + 100 And dBet1 + 100 <= iTableMax Then
+                dBet1 += 100
             Else
-                If iCash <= iTableMax Then
-                    iBet1 = iCash
+                If dCash <= iTableMax Then
+                    dBet1 = dCash
                 Else
-                    iBet1 = iTableMax
+                    dBet1 = iTableMax
                 End If
             End If
         Else
-            If iBet1 >= 100 Then
-                iBet1 -= 100
+            If dBet1 >= 100 Then
+                dBet1 -= 100
             Else
-                iBet1 = 0
+                dBet1 = 0
             End If
         End If
 
-        txtBet1.Text = iBet1
+        txtBet1.Text = dBet1
 
     End Sub
 
@@ -563,24 +563,24 @@ Partial Public Class frmMain
         'If bet button is "less" then take away the appropriate amount 
         'Take away amount unless it excceds - 0
         If btnBetMore.FlatStyle = Windows.Forms.FlatStyle.Flat Then
-            If iCash >= iBet1 + 500 And iBet1 + 500 <= iTableMax Then
-                iBet1 += 500
+            If dCash >= dBet1 + 500 And dBet1 + 500 <= iTableMax Then
+                dBet1 += 500
             Else
-                If iCash <= iTableMax Then
-                    iBet1 = iCash
+                If dCash <= iTableMax Then
+                    dBet1 = dCash
                 Else
-                    iBet1 = iTableMax
+                    dBet1 = iTableMax
                 End If
             End If
         Else
-            If iBet1 >= 500 Then
-                iBet1 -= 500
+            If dBet1 >= 500 Then
+                dBet1 -= 500
             Else
-                iBet1 = 0
+                dBet1 = 0
             End If
         End If
 
-        txtBet1.Text = iBet1
+        txtBet1.Text = dBet1
 
     End Sub
 
@@ -591,7 +591,7 @@ Partial Public Class frmMain
     Private Sub txtBet_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBet1.TextChanged
         'Update the tooltips with the new information 
 
-        If iBet1 >= iTableMin And iBet1 <= iTableMax And iBet1 <= iCash Then
+        If dBet1 >= iTableMin And dBet1 <= iTableMax And dBet1 <= dCash Then
             btnDeal.Enabled = True
             ToolTip1.SetToolTip(btnDeal, "Click to start a new hand")
         Else
@@ -829,46 +829,46 @@ Partial Public Class frmMain
 
         'Settle the split hand 
         If lblPlayer1s.Visible Then
-            ' The split hand is settled first, against iBet2. A bust there loses before the
+            ' The split hand is settled first, against dBet2. A bust there loses before the
             ' dealer's total is looked at.
             If iPlayer1sCardsSum > 21 Then
                 lblPlayer1sResults.Text = "Lose"
-                iCash -= iBet2
+                dCash -= dBet2
                 iPlayerBusts = iPlayerBusts + 1
                 iHandsLost = iHandsLost + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionGainOrLoss -= iBet2
-                dSessionTotalBet += iBet2
+                dSessionGainOrLoss -= dBet2
+                dSessionTotalBet += dBet2
                 UpdateStats()
             ElseIf iDealerCardsSum > 21 Then
                 lblPlayer1sResults.Text = "Win"
-                iCash += iBet2
+                dCash += dBet2
                 iHandsWon = iHandsWon + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionGainOrLoss += iBet2
-                dSessionTotalBet += iBet2
+                dSessionGainOrLoss += dBet2
+                dSessionTotalBet += dBet2
                 UpdateStats()
             ElseIf iDealerCardsSum = iPlayer1sCardsSum Then
                 lblPlayer1sResults.Text = "Push"
                 iHandsPushed = iHandsPushed + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionTotalBet += iBet2
+                dSessionTotalBet += dBet2
                 UpdateStats()
             ElseIf iDealerCardsSum > iPlayer1sCardsSum Then
                 lblPlayer1sResults.Text = "Lose"
-                iCash -= iBet2
+                dCash -= dBet2
                 iHandsLost = iHandsLost + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionGainOrLoss -= iBet2
-                dSessionTotalBet += iBet2
+                dSessionGainOrLoss -= dBet2
+                dSessionTotalBet += dBet2
                 UpdateStats()
             ElseIf iDealerCardsSum < iPlayer1sCardsSum Then
                 lblPlayer1sResults.Text = "Win"
-                iCash += iBet2
+                dCash += dBet2
                 iHandsWon = iHandsWon + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionGainOrLoss += iBet2
-                dSessionTotalBet += iBet2
+                dSessionGainOrLoss += dBet2
+                dSessionTotalBet += dBet2
                 UpdateStats()
             End If
         End If
@@ -877,12 +877,12 @@ Partial Public Class frmMain
         If iPlayer1CardsSum > 21 Then
             ' A bust is tested first, so it loses even when the dealer also busts.
             lblPlayer1Results.Text = "Lose"
-            iCash -= iBet1
+            dCash -= dBet1
             iPlayerBusts = iPlayerBusts + 1
             iHandsLost = iHandsLost + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionGainOrLoss -= iBet1
-            dSessionTotalBet += iBet1
+            dSessionGainOrLoss -= dBet1
+            dSessionTotalBet += dBet1
             UpdateStats()
         ElseIf iDealerCardsSum = 21 And iDealerCardCount = 2 And iDealerAces = 1 Then
             iDealerBlackjacks = iDealerBlackjacks + 1
@@ -891,7 +891,7 @@ Partial Public Class frmMain
                 iPlayerBlackjacks = iPlayerBlackjacks + 1
                 iHandsPushed = iHandsPushed + 1
                 iHandsPlayed = iHandsPlayed + 1
-                dSessionTotalBet += iBet1
+                dSessionTotalBet += dBet1
                 UpdateStats()
             Else
                 lblPlayer1Results.Text = "Lose"
@@ -900,14 +900,14 @@ Partial Public Class frmMain
                 If iPlayerInsurance = 1 Then
                     iHandsPushed = iHandsPushed + 1
                     iHandsPlayed = iHandsPlayed + 1
-                    dSessionTotalBet += iBet1
+                    dSessionTotalBet += dBet1
                     UpdateStats()
                 Else
-                    iCash -= iBet1
+                    dCash -= dBet1
                     iHandsLost = iHandsLost + 1
                     iHandsPlayed = iHandsPlayed + 1
-                    dSessionGainOrLoss -= iBet1
-                    dSessionTotalBet += iBet1
+                    dSessionGainOrLoss -= dBet1
+                    dSessionTotalBet += dBet1
                     UpdateStats()
                 End If
             End If
@@ -915,45 +915,45 @@ Partial Public Class frmMain
             ' A two-card 21 pays 3 to 2, so a bet of 10 wins 15, but only when there was no split.
             ' After a split it falls through to the 1 to 1 branches.
             lblPlayer1Results.Text = "Win"
-            iCash += iBet1 * 1.5
+            dCash += dBet1 * 1.5
             iPlayerBlackjacks = iPlayerBlackjacks + 1
             iHandsWon = iHandsWon + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionGainOrLoss += iBet1 * 1.5
-            dSessionTotalBet += iBet1
+            dSessionGainOrLoss += dBet1 * 1.5
+            dSessionTotalBet += dBet1
             UpdateStats()
         ElseIf iDealerCardsSum > 21 Then
             lblPlayer1Results.Text = "Win"
-            iCash += iBet1
+            dCash += dBet1
             ' A dealer bust is counted only in this branch. It is not counted when the main hand
             ' busted, nor on the split hand.
             iDealerBusts = iDealerBusts + 1
             iHandsWon = iHandsWon + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionGainOrLoss += iBet1
-            dSessionTotalBet += iBet1
+            dSessionGainOrLoss += dBet1
+            dSessionTotalBet += dBet1
             UpdateStats()
         ElseIf iDealerCardsSum = iPlayer1CardsSum Then
             lblPlayer1Results.Text = "Push"
             iHandsPushed = iHandsPushed + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionTotalBet += iBet1
+            dSessionTotalBet += dBet1
             UpdateStats()
         ElseIf iDealerCardsSum > iPlayer1CardsSum Then
             lblPlayer1Results.Text = "Lose"
-            iCash -= iBet1
+            dCash -= dBet1
             iHandsLost = iHandsLost + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionGainOrLoss -= iBet1
-            dSessionTotalBet += iBet1
+            dSessionGainOrLoss -= dBet1
+            dSessionTotalBet += dBet1
             UpdateStats()
         ElseIf iDealerCardsSum < iPlayer1CardsSum Then
             lblPlayer1Results.Text = "Win"
-            iCash += iBet1
+            dCash += dBet1
             iHandsWon = iHandsWon + 1
             iHandsPlayed = iHandsPlayed + 1
-            dSessionGainOrLoss += iBet1
-            dSessionTotalBet += iBet1
+            dSessionGainOrLoss += dBet1
+            dSessionTotalBet += dBet1
             UpdateStats()
         End If
 

@@ -11,12 +11,12 @@ Partial Public Class frmMain
     Dim iDealOptions As Integer = 1
     Dim iCardDelay As Integer = 100
     ''' <summary>
-    ''' This is declared Double despite the i prefix, as are both bets below. Any code that copies
-    ''' it into an Integer must convert it.
+    ''' Cash and both bets below are Doubles, so any code that copies one into an Integer must
+    ''' convert it.
     ''' </summary>
-    Dim iCash As Double = 100
-    Dim iBet1 As Double = 0
-    Dim iBet2 As Double = 0
+    Dim dCash As Double = 100
+    Dim dBet1 As Double = 0
+    Dim dBet2 As Double = 0
 
     'Table Variables
     '---------------------------------------------------------------------------------
@@ -77,7 +77,7 @@ Partial Public Class frmMain
     Dim strFilePath As String = ""
     Dim strImgFilePath As String = ""
     Dim strImgFileName As String = ""
-    Dim iShoeLeft As Double = 0 'Decimal allows for loose decks.
+    Dim dShoeLeft As Double = 0 'Decimal allows for loose decks.
 
     'Visibility Variables
     '---------------------------------------------------------------------------------
@@ -130,11 +130,11 @@ Partial Public Class frmMain
     Dim dSessionTotalBet As Double = 0.0
     Dim dSessionGainOrLoss As Double = 0.0
     ''' <summary>
-    ''' Field initializers run in declaration order, so iCash is already 100 here. Moving this line
-    ''' above iCash would make the buy-in 0. CInt rounds to the nearest integer, with halves going
+    ''' Field initializers run in declaration order, so dCash is already 100 here. Moving this line
+    ''' above dCash would make the buy-in 0. CInt rounds to the nearest integer, with halves going
     ''' to the even number.
     ''' </summary>
-    Dim iSessionBuyIn As Integer = CInt(iCash)
+    Dim iSessionBuyIn As Integer = CInt(dCash)
 
     Dim bSessionStatsVisible As Boolean = True
     Dim strFileAFilename As String = "Demo.bjltc"

@@ -2,10 +2,6 @@ Option Strict On
 Option Explicit On
 
 Imports System.Threading
-Imports System.IO
-Imports System.Media
-Imports System.Text.ASCIIEncoding
-Imports System.Drawing.Printing
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
@@ -362,8 +358,6 @@ Public Function GetImageFileName(ByVal iCardNumber As Integer, ByVal bFaceUp As 
 
     Dim strReturn As String
     Dim iCard As Integer
-    strReturn = ""
-    iCard = 0
 
     'Get the value of the Card, i.e. 1 to 4 are the Aces, 5 to 8 are the Kings, etc.
     'A value of 0 is shown with the image of card 52
@@ -767,7 +761,6 @@ Public Sub DisplayCardTotal(ByVal iPlayerNumber As Integer, ByVal iCardsSum As I
     'the card value, they will receive two values
     Dim strCardSum As String
 
-    strCardSum = ""
     strCardSum = iCardsSum.ToString
 
     'Check for blackjack, if so, display Blackjack for the appropriate player

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.AxHost
-Imports AxSHDocVw
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 #Region "Form Functions"
@@ -142,9 +139,7 @@ Partial Public Class frmMain
         'Disable deal button if player doesn't have any chips left
         If dBet1 = 0 Then
             btnDeal.Enabled = False
-            Dim strToolTip As String = ""
-            strToolTip = "Click on the chips below to place your bet. The current table limits are " & iTableMin.ToString & " to " & iTableMax.ToString & "."
-            ToolTip1.SetToolTip(btnDeal, strToolTip)
+            ToolTip1.SetToolTip(btnDeal, "Click on the chips below to place your bet. The current table limits are " & iTableMin.ToString & " to " & iTableMax.ToString & ".")
         End If
 
         'Update form depending on trial/registered status.
@@ -258,30 +253,30 @@ Partial Public Class frmMain
         'Reset visible running count
         iCurrentCount = 0
 
-        Dim itemp As Integer = 0
+        Dim iLength As Integer = 0
         Dim strRunningCount As String = iCurrentCount.ToString
-        itemp = strRunningCount.Length
+        iLength = strRunningCount.Length
 
         ' The running count is cut to 3 characters, or 4 when it starts with a minus sign. Here it
         ' is always 0 and shows "0".
-        If itemp > 3 Then
-            itemp = 3
+        If iLength > 3 Then
+            iLength = 3
             If strRunningCount.Substring(0, 1) = "-" Then
-                itemp = 4
+                iLength = 4
             End If
         End If
 
-        txtRunningCount.Text = strRunningCount.Substring(0, itemp)
+        txtRunningCount.Text = strRunningCount.Substring(0, iLength)
 
         'Reset True Count
         txtTrueCount.Text = "0.0"
 
         'Update number of decks remaining..
         strRunningCount = iNumberOfDecks.ToString
-        itemp = strRunningCount.Length
+        iLength = strRunningCount.Length
 
-        If itemp > 3 Then itemp = 3
-        txtDecksRemaining.Text = strRunningCount.Substring(0, itemp)
+        If iLength > 3 Then iLength = 3
+        txtDecksRemaining.Text = strRunningCount.Substring(0, iLength)
 
         'Update shoe remaining..
         txtShoeRemaining.Text = "100%"
@@ -844,7 +839,6 @@ Partial Public Class frmMain
     Private Sub UpdateCardCount()
 
         Dim strTrueCount, strRunningCount As String
-        Dim itemp As Integer = 0
 
         'Running count calculation..
         If iDeck(iCurrentCard) Mod 52 >= 1 And iDeck(iCurrentCard) Mod 52 <= 20 Then
@@ -853,19 +847,19 @@ Partial Public Class frmMain
             iCurrentCount = iCurrentCount + 1
         End If
 
-        Dim itemp2 As Integer = 0
+        Dim iLength As Integer = 0
 
         strRunningCount = iCurrentCount.ToString
 
-        itemp2 = strRunningCount.Length
-        If itemp2 > 4 Then
-            itemp2 = 4
+        iLength = strRunningCount.Length
+        If iLength > 4 Then
+            iLength = 4
             If strRunningCount.Substring(0, 1) = "-" Then
-                itemp2 = 4
+                iLength = 4
             End If
         End If
 
-        txtRunningCount.Text = strRunningCount.Substring(0, itemp2)
+        txtRunningCount.Text = strRunningCount.Substring(0, iLength)
 
         ' The card at iCurrentCard counts as dealt. For example, 2 decks with iCurrentCard 25 give
         ' 1 - 26/104 = 0.75.
@@ -875,43 +869,43 @@ Partial Public Class frmMain
         ' a whole 75 as "75%".
         strTrueCount = (dShoeLeft * 100).ToString
         iCnt2 = strTrueCount.Length
-        itemp2 = strTrueCount.Length
+        iLength = strTrueCount.Length
 
 
         For iCnt = 0 To iCnt2 - 1
             If strTrueCount.Substring(iCnt, 1) = "." Then
-                itemp2 = iCnt
+                iLength = iCnt
             End If
         Next
 
-        txtShoeRemaining.Text = strTrueCount.Substring(0, itemp2) & "%"
+        txtShoeRemaining.Text = strTrueCount.Substring(0, iLength) & "%"
 
 
         ' Decks left is the shoe fraction times the deck count, cut to 4 characters: 0.74038 * 2 =
         ' 1.4807 shows as "1.48".
         strTrueCount = (dShoeLeft * iNumberOfDecks).ToString
 
-        itemp2 = strTrueCount.Length
-        If itemp2 > 4 Then
-            itemp2 = 4
+        iLength = strTrueCount.Length
+        If iLength > 4 Then
+            iLength = 4
         End If
 
-        txtDecksRemaining.Text = strTrueCount.Substring(0, itemp2)
+        txtDecksRemaining.Text = strTrueCount.Substring(0, iLength)
 
         ' True count is the running count per deck left. For example, 5 over 1.5 decks is 3.333,
         ' shown as "3.3". A negative value keeps one more character, so it shows as "-3.3".
         strTrueCount = (iCurrentCount / (dShoeLeft * iNumberOfDecks)).ToString
 
-        itemp2 = strTrueCount.Length
+        iLength = strTrueCount.Length
 
-        If itemp2 > 3 Then
-            itemp2 = 3
+        If iLength > 3 Then
+            iLength = 3
             If strTrueCount.Substring(0, 1) = "-" Then
-                itemp2 = 4
+                iLength = 4
             End If
         End If
 
-        txtTrueCount.Text = strTrueCount.Substring(0, itemp2)
+        txtTrueCount.Text = strTrueCount.Substring(0, iLength)
 
 
     End Sub
@@ -929,13 +923,11 @@ Partial Public Class frmMain
             lblRunningCount.Visible = False
             txtRunningCount.Visible = False
             mnuViewRunningCount.Text = "Show Running Count"
-            bRunningCountVisible = False
         Else
             bRunningCountVisible = True
             lblRunningCount.Visible = True
             txtRunningCount.Visible = True
             mnuViewRunningCount.Text = "Hide Running Count"
-            bRunningCountVisible = True
         End If
     End Sub
 #End Region
@@ -950,13 +942,11 @@ Partial Public Class frmMain
             lblTrueCount.Visible = False
             txtTrueCount.Visible = False
             mnuViewTrueCount.Text = "Show True Count"
-            bTrueCountVisible = False
         Else
             bTrueCountVisible = True
             lblTrueCount.Visible = True
             txtTrueCount.Visible = True
             mnuViewTrueCount.Text = "Hide True Count"
-            bTrueCountVisible = True
         End If
     End Sub
 #End Region
@@ -972,13 +962,11 @@ Partial Public Class frmMain
             lblDecksRemaining.Visible = False
             txtDecksRemaining.Visible = False
             mnuViewDecksRemaining.Text = "Show Decks Remaining"
-            bDecksRemainingVisible = False
         Else
             bDecksRemainingVisible = True
             lblDecksRemaining.Visible = True
             txtDecksRemaining.Visible = True
             mnuViewDecksRemaining.Text = "Hide Decks Remaining"
-            bDecksRemainingVisible = True
         End If
     End Sub
 #End Region
@@ -1040,9 +1028,6 @@ Partial Public Class frmMain
         mnuOpponentsHands.Checked = bOpponentsHandsFaceDown
     End Sub
 #End Region
-
-#End Region
-#Region "Game Play"
 
 #End Region
 End Class

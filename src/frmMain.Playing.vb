@@ -1,6 +1,3 @@
-Imports System.Math
-Imports System.IO
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -14,7 +11,6 @@ Partial Public Class frmMain
             lblShoeRemaining.Visible = False
             txtShoeRemaining.Visible = False
             mnuViewShoeRemaining.Text = "Show Shoe Remaining"
-            bShoeRemainingVisible = False
 
         Else
 
@@ -22,7 +18,6 @@ Partial Public Class frmMain
             lblShoeRemaining.Visible = True
             txtShoeRemaining.Visible = True
             mnuViewShoeRemaining.Text = "Hide Shoe Remaining"
-            bShoeRemainingVisible = True
         End If
 
     End Sub
@@ -199,9 +194,7 @@ Partial Public Class frmMain
             ToolTip1.SetToolTip(btnDeal, "Click to start a new hand")
         Else
             btnDeal.Enabled = False
-            Dim strTTText As String = ""
-            strTTText = "Click on the chips below to place your bet. The current table limits are " + iTableMin.ToString + " to " + iTableMax.ToString + "."
-            ToolTip1.SetToolTip(btnDeal, strTTText)
+            ToolTip1.SetToolTip(btnDeal, "Click on the chips below to place your bet. The current table limits are " + iTableMin.ToString + " to " + iTableMax.ToString + ".")
         End If
 
         'If they don't have enough chips, disable the deal button 
@@ -596,9 +589,7 @@ Partial Public Class frmMain
             ToolTip1.SetToolTip(btnDeal, "Click to start a new hand")
         Else
             btnDeal.Enabled = False
-            Dim strTTText As String = ""
-            strTTText = "Click on the chips below to place your bet. The current table limits are " + iTableMin.ToString + " to " + iTableMax.ToString + "."
-            ToolTip1.SetToolTip(btnDeal, strTTText)
+            ToolTip1.SetToolTip(btnDeal, "Click on the chips below to place your bet. The current table limits are " + iTableMin.ToString + " to " + iTableMax.ToString + ".")
         End If
 
     End Sub

@@ -3,9 +3,7 @@ Option Explicit On
 
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
-#Region "Lesson 3 Variables and Methods"
-#End Region
-#Region "Statics Panel Components"
+#Region "Statistics Panel Components"
 	''' <summary>
 	''' Writes the session figures into the session statistics panel.
 	''' </summary>

@@ -409,7 +409,6 @@ Public Class frmLesson1
                     ' in 3 hands is 66.666... and becomes "66.66%". A perfect run is "100%".
                     If iLen > 5 Then iLen = 5
                     strHistory(2) = strAccuracy.Substring(0, iLen) & "%"
-                    strHistory(3) = strHistory(3)
                     lvItem = New ListViewItem(strHistory)
                     lvHistory.Items.Add(lvItem)
                     iLifetimeHandsPlayed = iLifetimeHandsPlayed + strHistory(0)
@@ -768,14 +767,12 @@ Public Class frmLesson1
     ''' nine (22) give 1 + 9 = 10 with one ace, so the hand reads "10 or 20".
     ''' </summary>
     Public Function AddCards(ByRef iCardsArray() As Integer, ByRef iAces As Integer) As Integer
-        Dim iPlayerTotal As Integer = 0
         Dim x As Integer
         Dim sum As Integer
         Dim lastCard As Integer = 0
         iAces = 0
 
         sum = 0
-        x = UBound(iCardsArray)
 
         For x = 0 To UBound(iCardsArray)
             ' Card numbers map to ranks in blocks of four: 1-4 are aces, 5-20 are ten-values,

@@ -27,10 +27,10 @@ Public Class frmLesson4
     Dim iSeconds As Integer = 0
     Dim iMS As Integer = 0
     Dim dMSTotal As Double = 0
-    Dim strHours As String = CType(0, String)
-    Dim strMinutes As String = CType(0, String)
-    Dim strSeconds As String = CType(0, String)
-    Dim strMS As String = CType(0, String)
+    Dim strHours As String = "0"
+    Dim strMinutes As String = "0"
+    Dim strSeconds As String = "0"
+    Dim strMS As String = "0"
     Dim iTries As Integer = 0
     Dim strProfileName As String = ""
     Dim strProfileFileName As String = ""
@@ -340,7 +340,6 @@ Public Class frmLesson4
         'Reset time and convert total to average time
         iMinutes = 0
         iSeconds = 0
-        iMS = 0
         iMS = CInt(dMSTotal)
         ' The average is split into minutes, seconds and hundredths only; hours are not separated
         ' out here.

@@ -50,7 +50,6 @@ Partial Public Class frmStatistics
 
     Private Sub frmStatistics_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Set the stats
-        Dim i As Integer = 0
         '----------------------------
         'load the lifetime stuff
         '----------------------------
@@ -86,7 +85,6 @@ Partial Public Class frmStatistics
     End Sub
 
     Private Sub UpdateStats()
-        Dim strOutput As String = ""
         '-------------------------
         'update the lifetime stats
         '-------------------------
@@ -104,7 +102,7 @@ Partial Public Class frmStatistics
         ' The average is total bet over hands played, so $500 over 40 hands gives 12.5, shown as
         ' "$12.50". With no hands, a message replaces the average.
         If iHandsPlayed > 0 Then
-            lblLifetimeAverageBet.Text = ConvertNumberToDollar(dLifetimeTotalBet / CDbl(iHandsPlayed), True)
+            lblLifetimeAverageBet.Text = ConvertNumberToDollar(dLifetimeTotalBet / iHandsPlayed, True)
         Else
             lblLifetimeAverageBet.Text = "No Hands Played Yet"
         End If

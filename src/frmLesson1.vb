@@ -769,7 +769,7 @@ Public Class frmLesson1
     Public Function AddCards(ByRef iCardsArray() As Integer, ByRef iAces As Integer) As Integer
         Dim x As Integer
         Dim sum As Integer
-        Dim lastCard As Integer = 0
+        Dim iCard As Integer = 0
         iAces = 0
 
         sum = 0
@@ -778,33 +778,33 @@ Public Class frmLesson1
             ' Card numbers map to ranks in blocks of four: 1-4 are aces, 5-20 are ten-values,
             ' 21-24 nines, and so on down to 49-51 plus 0 as twos. Empty slots hold -1, and VB's
             ' Mod keeps the sign, so -1 Mod 52 is -1, matches no range and adds nothing.
-            lastCard = iCardsArray(x) Mod 52
-            If lastCard >= 1 And lastCard <= 4 Then 'Aces
+            iCard = iCardsArray(x) Mod 52
+            If iCard >= 1 And iCard <= 4 Then 'Aces
                 sum += 1
                 iAces += 1
-            ElseIf lastCard >= 5 And lastCard <= 8 Then
+            ElseIf iCard >= 5 And iCard <= 8 Then
                 sum += 10
-            ElseIf lastCard >= 9 And lastCard <= 12 Then
+            ElseIf iCard >= 9 And iCard <= 12 Then
                 sum += 10
-            ElseIf lastCard >= 13 And lastCard <= 16 Then
+            ElseIf iCard >= 13 And iCard <= 16 Then
                 sum += 10
-            ElseIf lastCard >= 17 And lastCard <= 20 Then
+            ElseIf iCard >= 17 And iCard <= 20 Then
                 sum += 10
-            ElseIf lastCard >= 21 And lastCard <= 24 Then
+            ElseIf iCard >= 21 And iCard <= 24 Then
                 sum += 9
-            ElseIf lastCard >= 25 And lastCard <= 28 Then
+            ElseIf iCard >= 25 And iCard <= 28 Then
                 sum += 8
-            ElseIf lastCard >= 29 And lastCard <= 32 Then
+            ElseIf iCard >= 29 And iCard <= 32 Then
                 sum += 7
-            ElseIf lastCard >= 33 And lastCard <= 36 Then
+            ElseIf iCard >= 33 And iCard <= 36 Then
                 sum += 6
-            ElseIf lastCard >= 37 And lastCard <= 40 Then
+            ElseIf iCard >= 37 And iCard <= 40 Then
                 sum += 5
-            ElseIf lastCard >= 41 And lastCard <= 44 Then
+            ElseIf iCard >= 41 And iCard <= 44 Then
                 sum += 4
-            ElseIf lastCard >= 45 And lastCard <= 48 Then
+            ElseIf iCard >= 45 And iCard <= 48 Then
                 sum += 3
-            ElseIf (lastCard >= 49 And lastCard <= 51) Or lastCard = 0 Then
+            ElseIf (iCard >= 49 And iCard <= 51) Or iCard = 0 Then
                 sum += 2
             End If
         Next
